@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 Public Class Form1Tests
 
     Private Shared Function Clicar(form As Form1, botao As String, caixa As String) As String
@@ -24,7 +22,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub IdiomaShowsTheThreadCultureAndInputLanguage()
         Dim cultura = Application.CurrentCulture
-        Application.CurrentCulture = New CultureInfo("pt-BR")
+        Application.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Try
             Using form As New Form1()
                 form.Show()
