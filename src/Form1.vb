@@ -29,10 +29,7 @@ Public Class Form1
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Handles ties this to btnEmpresaProduto despite the method name.
-    ''' </summary>
-    Private Sub btnProduto_Click(sender As Object, e As EventArgs) Handles btnEmpresaProduto.Click
+    Private Sub btnEmpresaProduto_Click(sender As Object, e As EventArgs) Handles btnEmpresaProduto.Click
         Try
             txtInfo2.Text &= "CompanyName    : " & Application.CompanyName.ToString & vbCrLf
             txtInfo2.Text &= "ProductName    : " & Application.ProductName.ToString & vbCrLf
